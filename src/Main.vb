@@ -59,6 +59,34 @@ Public Class Main
     End Sub
 
     ''' <summary>
+    ''' The display area lies between the two icon bars, from (178, 110) and 284 px wide. Small
+    ''' ends above the joystick box at y 287, Full at the bottom of the inner display at y 339.
+    ''' </summary>
+    Sub init()
+        DisplaySize_Small = New Point(284, 177)
+        DisplaySize_Full = New Point(284, 229)
+        Panel_MainDisplay.Location = New Point(178, 110)
+        Panel_MainDisplay.Size = DisplaySize_Full
+        Panel_Abstützinfo.Location = New Point(178, 110)
+        Panel_Abstützinfo.Size = DisplaySize_Full
+        wb_status.Location = New Point(178, 110)
+        wb_status.Size = DisplaySize_Full
+        ZeichenflächeX = Panel_MainDisplay.Width
+        ZeichenflächeY = Panel_MainDisplay.Height
+
+        Leiterlänge = 8
+        LeiterlängeMax = 30
+        ' The reach for the four persons in the basket.
+        V_Ausladung_Max = 18
+        ' 32 m of ladder and arm raised to 75° rise 139 px, which leaves room for the basket above
+        ' the pivot at y 160.
+        Längenfaktor = 4.5
+
+        Page = 100
+        SetPageIcons(Page)
+    End Sub
+
+    ''' <summary>
     ''' This hides everything that any page can show, so each page only displays what SetPageIcons
     ''' turns on again. JSC(0) also clears every joystick arrow.
     ''' </summary>
