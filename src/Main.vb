@@ -870,6 +870,15 @@ Public Class Main
         Panel_MainDisplay.Refresh()
     End Sub
 
+    Sub Drehen_rechts()
+        ' The turntable turns all the way round, 1° per call, so the angle wraps within 0 to 359°.
+        V_Drehwinkel = (V_Drehwinkel + 1) Mod 360
+    End Sub
+
+    Sub Drehen_links()
+        V_Drehwinkel = (V_Drehwinkel + 359) Mod 360
+    End Sub
+
     ''' <summary>
     ''' The parameter is Integer, so Double angles passed in are rounded to whole degrees. The
     ''' movement routines only change angles in whole degrees. Example: 90 gives π/2.

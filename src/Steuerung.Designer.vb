@@ -37,6 +37,8 @@ Partial Class Steuerung
         Me.Timer_Einfahren = New System.Windows.Forms.Timer(Me.components)
         Me.Timer_KA_Aufrichten = New System.Windows.Forms.Timer(Me.components)
         Me.Timer_KA_Neigen = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_Drehen_rechts = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_Drehen_links = New System.Windows.Forms.Timer(Me.components)
         CType(Me.pb_Ausfahren, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pb_KA_Aufrichten, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pb_Einfahren, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -170,4 +172,6 @@ Partial Class Steuerung
     Friend WithEvents Timer_Einfahren As System.Windows.Forms.Timer
     Friend WithEvents Timer_KA_Aufrichten As System.Windows.Forms.Timer
     Friend WithEvents Timer_KA_Neigen As System.Windows.Forms.Timer
+    Friend WithEvents Timer_Drehen_rechts As System.Windows.Forms.Timer
+    Friend WithEvents Timer_Drehen_links As System.Windows.Forms.Timer
 End Class

@@ -38,8 +38,10 @@ Public Class Steuerung
         Timer_Neigen.Stop()
     End Sub
     Private Sub pb_Drehen_rechts_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_Drehen_rechts.MouseUp
+        Timer_Drehen_rechts.Stop()
     End Sub
     Private Sub pb_Drehen_rechts_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_Drehen_rechts.MouseDown
+        Timer_Drehen_rechts.Start()
     End Sub
     Private Sub pb_Aufrichten_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_Aufrichten.MouseDown
         Timer_Aufrichten.Start()
@@ -48,8 +50,10 @@ Public Class Steuerung
         Timer_Aufrichten.Stop()
     End Sub
     Private Sub pb_Drehen_links_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_Drehen_links.MouseDown
+        Timer_Drehen_links.Start()
     End Sub
     Private Sub pb_Drehen_links_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_Drehen_links.MouseUp
+        Timer_Drehen_links.Stop()
     End Sub
     Private Sub Timer_Aufrichten_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Aufrichten.Tick
         Main.Aufrichten()
@@ -114,5 +118,11 @@ Public Class Steuerung
 
     Private Sub Timer_Neigen_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Neigen.Tick
         Main.Neigen()
+    End Sub
+    Private Sub Timer_Drehen_rechts_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Drehen_rechts.Tick
+        Main.Drehen_rechts()
+    End Sub
+    Private Sub Timer_Drehen_links_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Drehen_links.Tick
+        Main.Drehen_links()
     End Sub
 End Class
