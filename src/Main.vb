@@ -530,7 +530,7 @@ Public Class Main
         DocText += "   <p style=""font-family:'Courier New',sans-serif; font-size:14px; color:black"">" & vbCrLf
         DocText += "    <b>" & vbCrLf
         ' The 2.0 m in front is fixed text and is not added to the shown length.
-        DocText += vbTab & vbTab & "(2.0m)+ " & V_Leiterlänge_Ist.ToString & "m" & vbCrLf
+        DocText += vbTab & vbTab & "(2.0m)+ " & Leiterlänge.ToString & "m" & vbCrLf
         DocText += vbTab & vbTab & "<br>" & Aufrichtewinkel.ToString & "°" & vbCrLf
         DocText += vbTab & vbTab & "<br>" & Korbarmwinkel.ToString & "°" & vbCrLf
         DocText += vbTab & vbTab & "<br>" & V_Drehwinkel.ToString & "°" & vbCrLf
