@@ -699,6 +699,12 @@ Public Class Main
         Select Case Page
             Case 100
                 Page = 112
+                ' Page 100 stops the timer, so a generator switched on that has not had its first
+                ' tick yet gets the timer again.
+                If V_Generator = 1 And V_Generator_Sicherung = 0 Then
+                    Timer1.Interval = 3000
+                    Timer1.Start()
+                End If
             Case 112
                 Page = 100
         End Select
@@ -814,7 +820,7 @@ Public Class Main
     Sub Aufrichten()
         ' Raising moves 1° per call and stops at 75°.
         If Aufrichtewinkel < 75 Then Aufrichtewinkel = Aufrichtewinkel + 1
-        Panel_MainDisplay.Refresh()
+        RefreshMainDisplay()
     End Sub
 
     Sub Neigen()
@@ -831,7 +837,7 @@ Public Class Main
                 Page = 12000
                 SetPageIcons(Page)
             Else
-                Panel_MainDisplay.Refresh()
+                RefreshMainDisplay()
             End If
         End If
     End Sub
@@ -843,14 +849,14 @@ Public Class Main
             Page = 12000
             SetPageIcons(Page)
         Else
-            Panel_MainDisplay.Refresh()
+            RefreshMainDisplay()
         End If
     End Sub
 
     Sub einfahren()
         ' Retracting stops at 8 m.
         If Leiterlänge > 8 Then Leiterlänge = Leiterlänge - 0.25
-        Panel_MainDisplay.Refresh()
+        RefreshMainDisplay()
     End Sub
 
     Sub KA_Neigen()
@@ -860,14 +866,14 @@ Public Class Main
             Page = 10072
             SetPageIcons(Page)
         Else
-            Panel_MainDisplay.Refresh()
+            RefreshMainDisplay()
         End If
     End Sub
 
     Sub KA_Aufrichten()
         ' The arm cannot be raised past 0°.
         If Korbarmwinkel > 0 Then Korbarmwinkel = Korbarmwinkel - 1
-        Panel_MainDisplay.Refresh()
+        RefreshMainDisplay()
     End Sub
 
     Sub Drehen_rechts()
@@ -880,6 +886,20 @@ Public Class Main
     End Sub
 
     ''' <summary>
+    ''' A hidden panel does not paint, yet its paint handler measures the reach that the moves
+    ''' test. While a page hides the panel, the handler therefore draws into a throwaway bitmap.
+    ''' </summary>
+    Private Sub RefreshMainDisplay()
+        If Panel_MainDisplay.Visible Then
+            Panel_MainDisplay.Refresh()
+        Else
+            Using b As New Bitmap(Panel_MainDisplay.Width, Panel_MainDisplay.Height), g As Graphics = Graphics.FromImage(b)
+                Panel_MainDisplay_Paint(Panel_MainDisplay, New PaintEventArgs(g, Panel_MainDisplay.ClientRectangle))
+            End Using
+        End If
+    End Sub
+
+    ''' <summary>
     ''' The parameter is Integer, so Double angles passed in are rounded to whole degrees. The
     ''' movement routines only change angles in whole degrees. Example: 90 gives π/2.
     ''' </summary>
@@ -889,8 +909,8 @@ Public Class Main
 
     ''' <summary>
     ''' Besides drawing, this handler recomputes V_Leiterlänge_Kann and V_Ausladung_Kann. The
-    ''' movement routines test those values, so a Refresh has to run between two moves. Otherwise
-    ''' the limits are checked against the previous position.
+    ''' movement routines test those values, so RefreshMainDisplay has to run between two moves.
+    ''' Otherwise the limits are checked against the previous position.
     ''' </summary>
     Private Sub Panel_MainDisplay_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel_MainDisplay.Paint
 
@@ -984,6 +1004,10 @@ Public Class Main
         ' The large figure at the top right is the remaining extension length, shown with one
         ' decimal.
         e.Graphics.DrawString(FormatNumber(V_Leiterlänge_Kann, 1).ToString, f2, Brushes.Black, 210, 5)
+        f.Dispose()
+        f1.Dispose()
+        f2.Dispose()
+        p.Dispose()
 
     End Sub
 

@@ -54,6 +54,10 @@ Public Class LadderTests
             Tick(S(), h)
             Assert.Equal(100, f.Page)
         Next
+        ' A function page hides the side view; the reach is measured all the same.
+        Home().bn_R4.PerformClick()
+        ExtendToReachLimit(f)
+        Assert.Equal(length, CDbl(Value("Leiterlänge")))
     End Sub
 
     <Fact>
