@@ -935,7 +935,6 @@ Public Class Main
 
         'Leiter mit Winkel berechnen
         Punkt1 = New Point(40, 160)
-        Punkt2 = New Point(Leiterlänge * Längenfaktor, ZeichenflächeY / 2)
 
         ' The angle is negated because screen y grows downward. A positive Aufrichtewinkel must
         ' therefore move the tip up from the pivot at (40, 160).
@@ -998,12 +997,12 @@ Public Class Main
 
         e.Graphics.DrawString(V_ZuladungKG.ToString & " kg", f1, Brushes.Black, 80, 205)
 
-        e.Graphics.DrawString(FormatNumber(V_Ausladung_Kann, 1).ToString & " m", f1, Brushes.Black, 180, 205)
+        e.Graphics.DrawString(FormatNumber(V_Ausladung_Kann, 1) & " m", f1, Brushes.Black, 180, 205)
 
         Dim f2 As New Font("Courier New", 24, FontStyle.Bold, GraphicsUnit.Pixel)
         ' The large figure at the top right is the remaining extension length, shown with one
         ' decimal.
-        e.Graphics.DrawString(FormatNumber(V_Leiterlänge_Kann, 1).ToString, f2, Brushes.Black, 210, 5)
+        e.Graphics.DrawString(FormatNumber(V_Leiterlänge_Kann, 1), f2, Brushes.Black, 210, 5)
         f.Dispose()
         f1.Dispose()
         f2.Dispose()
