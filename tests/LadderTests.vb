@@ -4,26 +4,26 @@ Imports L32A_Simulator_Korbdisplay
 Public Class LadderTests
 
     <Fact>
-    Public Sub J12_EachMoveStepsAndStopsAtItsBound()
+    Public Sub EachMoveStepsAndStopsAtItsBound()
         Dim f As Main = Home()
-        Tick(S(), "Timer_Aufrichten_Tick")
+        Tick(SteuerungWindow(), "Timer_Aufrichten_Tick")
         Assert.Equal(1.0, CDbl(Value("Aufrichtewinkel")))
-        Tick(S(), "Timer_Aufrichten_Tick", 80)
+        Tick(SteuerungWindow(), "Timer_Aufrichten_Tick", 80)
         Assert.Equal(75.0, CDbl(Value("Aufrichtewinkel")))
-        Tick(S(), "Timer_KA_Neigen_Tick", 80)
+        Tick(SteuerungWindow(), "Timer_KA_Neigen_Tick", 80)
         Assert.Equal(75.0, CDbl(Value("Korbarmwinkel")))
-        Tick(S(), "Timer_KA_Aufrichten_Tick", 80)
+        Tick(SteuerungWindow(), "Timer_KA_Aufrichten_Tick", 80)
         Assert.Equal(0.0, CDbl(Value("Korbarmwinkel")))
-        Tick(S(), "Timer_AusFahren_Tick")
+        Tick(SteuerungWindow(), "Timer_AusFahren_Tick")
         Assert.Equal(8.25, CDbl(Value("Leiterlänge")))
         Assert.Equal(21.75, CDbl(Value("V_Leiterlänge_Kann")))
-        Tick(S(), "Timer_AusFahren_Tick", 90)
+        Tick(SteuerungWindow(), "Timer_AusFahren_Tick", 90)
         Assert.Equal(30.0, CDbl(Value("Leiterlänge")))
         Assert.Equal(0.0, CDbl(Value("V_Leiterlänge_Kann")))
-        Tick(S(), "Timer_Einfahren_Tick", 90)
+        Tick(SteuerungWindow(), "Timer_Einfahren_Tick", 90)
         Assert.Equal(8.0, CDbl(Value("Leiterlänge")))
         Assert.Equal(22.0, CDbl(Value("V_Leiterlänge_Kann")))
-        Tick(S(), "Timer_Neigen_Tick", 90)
+        Tick(SteuerungWindow(), "Timer_Neigen_Tick", 90)
         Assert.Equal(-12.0, CDbl(Value("Aufrichtewinkel")))
         Assert.Equal(100, f.Page)
     End Sub
@@ -31,13 +31,13 @@ Public Class LadderTests
     Private Sub ExtendToReachLimit(ByVal f As Main)
         For k As Integer = 1 To 60
             If f.Page = 12000 Then Exit For
-            Tick(S(), "Timer_AusFahren_Tick")
+            Tick(SteuerungWindow(), "Timer_AusFahren_Tick")
         Next
         Assert.Equal(12000, f.Page)
     End Sub
 
     <Fact>
-    Public Sub J13_ReachLimit_OpensPage12000UntilABackingMove()
+    Public Sub ReachLimit_OpensPage12000UntilABackingMove()
         Dim f As Main = Home()
         ExtendToReachLimit(f)
         Assert.Equal(0.0, CDbl(Value("V_Ausladung_Kann")))
@@ -45,13 +45,13 @@ Public Class LadderTests
         Assert.Equal("01100010", Arrows())
         Dim length As Double = CDbl(Value("Leiterlänge"))
         For Each h As String In {"Timer_AusFahren_Tick", "Timer_Neigen_Tick", "Timer_KA_Aufrichten_Tick"}
-            Tick(S(), h)
+            Tick(SteuerungWindow(), h)
             Assert.Equal(12000, f.Page)
         Next
         Assert.Equal(length, CDbl(Value("Leiterlänge")))
         For Each h As String In {"Timer_Aufrichten_Tick", "Timer_Einfahren_Tick", "Timer_KA_Neigen_Tick"}
             ExtendToReachLimit(f)
-            Tick(S(), h)
+            Tick(SteuerungWindow(), h)
             Assert.Equal(100, f.Page)
         Next
         ' A function page hides the side view; the reach is measured all the same.
@@ -61,11 +61,11 @@ Public Class LadderTests
     End Sub
 
     <Fact>
-    Public Sub J14_ArmLimit_OnlyOkLeavesPage10072()
+    Public Sub ArmLimit_OnlyOkLeavesPage10072()
         Dim f As Main = Home()
-        Tick(S(), "Timer_KA_Neigen_Tick", 39)
+        Tick(SteuerungWindow(), "Timer_KA_Neigen_Tick", 39)
         Assert.Equal(100, f.Page)
-        Tick(S(), "Timer_KA_Neigen_Tick")
+        Tick(SteuerungWindow(), "Timer_KA_Neigen_Tick")
         Assert.Equal(10072, f.Page)
         Assert.Equal(40.0, CDbl(Value("Korbarmwinkel")))
         Assert.True(f.pb_display.Visible)
@@ -75,7 +75,7 @@ Public Class LadderTests
             Assert.Equal(Color.Yellow.ToArgb(), b.GetPixel(236, 291).ToArgb())
         End Using
         For Each h As String In {"Timer_KA_Neigen_Tick", "Timer_Neigen_Tick", "Timer_Aufrichten_Tick"}
-            Tick(S(), h)
+            Tick(SteuerungWindow(), h)
             Assert.Equal(10072, f.Page)
         Next
         Assert.Equal(40.0, CDbl(Value("Korbarmwinkel")))
@@ -99,14 +99,14 @@ Public Class LadderTests
     End Sub
 
     <Fact>
-    Public Sub J15_RotateTurnsByOneDegreeAndWraps()
+    Public Sub RotateTurnsByOneDegreeAndWraps()
         Home()
         SetValue("V_Drehwinkel", 0.0)
-        Tick(S(), "Timer_Drehen_links_Tick")
+        Tick(SteuerungWindow(), "Timer_Drehen_links_Tick")
         Assert.Equal(359.0, CDbl(Value("V_Drehwinkel")))
-        Tick(S(), "Timer_Drehen_rechts_Tick")
+        Tick(SteuerungWindow(), "Timer_Drehen_rechts_Tick")
         Assert.Equal(0.0, CDbl(Value("V_Drehwinkel")))
-        Tick(S(), "Timer_Drehen_rechts_Tick")
+        Tick(SteuerungWindow(), "Timer_Drehen_rechts_Tick")
         Assert.Equal(1.0, CDbl(Value("V_Drehwinkel")))
     End Sub
 End Class

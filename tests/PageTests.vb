@@ -4,7 +4,7 @@ Imports L32A_Simulator_Korbdisplay
 Public Class PageTests
 
     <Fact>
-    Public Sub J1_Start_ShowsMenuAndSideView()
+    Public Sub Start_ShowsMenuAndSideView()
         Dim f As Main = Home()
         Assert.Equal("FF Aldalix Korbdisplay Simulator", f.Text)
         Assert.Equal(100, f.Page)
@@ -19,7 +19,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J2_L5AndR5_PageBetweenTheMenus()
+    Public Sub L5AndR5_PageBetweenTheMenus()
         Dim f As Main = Home()
         f.bn_L5.PerformClick()
         Assert.Equal(200, f.Page)
@@ -33,7 +33,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J3_AutomaticLadderStorage()
+    Public Sub AutomaticLadderStorage()
         Dim f As Main = Home()
         f.bn_L1.PerformClick()
         Assert.Equal(101, f.Page)
@@ -46,7 +46,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J4_TCS_RecordsThenPlays()
+    Public Sub TCS_RecordsThenPlays()
         Dim f As Main = Home()
         f.bn_L2.PerformClick()
         Assert.Equal(102, f.Page)
@@ -93,7 +93,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J5_Sprossengleich_AlternatesOnEachTick()
+    Public Sub Sprossengleich_AlternatesOnEachTick()
         Dim f As Main = Home()
         f.bn_L3.PerformClick()
         Assert.Equal(103, f.Page)
@@ -111,7 +111,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J6_ReturnFunction_EmptiesWhileOn()
+    Public Sub ReturnFunction_EmptiesWhileOn()
         Dim f As Main = Home()
         f.bn_L4.PerformClick()
         Assert.Equal(104, f.Page)
@@ -140,7 +140,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J7_StatusAndOutriggerInfo()
+    Public Sub StatusAndOutriggerInfo()
         Dim f As Main = Home()
         f.bn_R1.PerformClick()
         Assert.Equal(110, f.Page)
@@ -158,7 +158,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J8_Lighting_EachButtonTogglesItsOwnDot()
+    Public Sub Lighting_EachButtonTogglesItsOwnDot()
         Dim f As Main = Home()
         f.bn_R2.PerformClick()
         Assert.Equal(111, f.Page)
@@ -177,7 +177,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J9_Generator_SecondImageFromFirstTick()
+    Public Sub Generator_SecondImageFromFirstTick()
         Dim f As Main = Home()
         f.bn_R3.PerformClick()
         Assert.Equal(112, f.Page)
@@ -196,7 +196,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J10_BasketStorage_ShowsAusfahrenWhileOn()
+    Public Sub BasketStorage_ShowsAusfahrenWhileOn()
         Dim f As Main = Home()
         f.bn_R4.PerformClick()
         Assert.Equal(113, f.Page)
@@ -211,7 +211,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J11_ShaftRescue_ShowsNeigenAndAufrichtenWhileOn()
+    Public Sub ShaftRescue_ShowsNeigenAndAufrichtenWhileOn()
         Dim f As Main = Home()
         f.bn_L5.PerformClick()
         f.bn_L1.PerformClick()
@@ -227,26 +227,26 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub J16_InfoWindow_FollowsThePage()
+    Public Sub InfoWindow_FollowsThePage()
         Dim f As Main = Home()
         f.tsBn_Info.PerformClick()
-        Assert.True(I().Visible)
-        Assert.Equal(f.Right + 5, I().Left)
-        Assert.Contains("Hauptmenü 1/2", I().RTB_info.Text)
+        Assert.True(InfoWindow().Visible)
+        Assert.Equal(f.Right + 5, InfoWindow().Left)
+        Assert.Contains("Hauptmenü 1/2", InfoWindow().RTB_info.Text)
         f.bn_L1.PerformClick()
-        Assert.Contains("Automatische Leiterablage", I().RTB_info.Text)
+        Assert.Contains("Automatische Leiterablage", InfoWindow().RTB_info.Text)
         f.bn_L1.PerformClick()
         f.tsBn_Info.PerformClick()
-        Assert.False(I().Visible)
+        Assert.False(InfoWindow().Visible)
     End Sub
 
     <Fact>
-    Public Sub J17_SteuerungWindow_ShowsBelowMainAndHides()
+    Public Sub SteuerungWindow_ShowsBelowMainAndHides()
         Dim f As Main = Home()
         f.tsBn_Steuerung.PerformClick()
-        Assert.True(S().Visible)
-        Assert.Equal(f.Top + 510, S().Top)
+        Assert.True(SteuerungWindow().Visible)
+        Assert.Equal(f.Top + 510, SteuerungWindow().Top)
         f.tsBn_Steuerung.PerformClick()
-        Assert.False(S().Visible)
+        Assert.False(SteuerungWindow().Visible)
     End Sub
 End Class

@@ -10,18 +10,18 @@ Imports L32A_Simulator_Korbdisplay
 Module Sim
     Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
 
-    Function M() As Main
+    Function MainWindow() As Main
         Dim f As Main = Global.L32A_Simulator_Korbdisplay.My.MyProject.Forms.Main
         If Not f.Visible Then f.Show()
         Application.DoEvents()
         Return f
     End Function
 
-    Function S() As Steuerung
+    Function SteuerungWindow() As Steuerung
         Return Global.L32A_Simulator_Korbdisplay.My.MyProject.Forms.Steuerung
     End Function
 
-    Function I() As Info
+    Function InfoWindow() As Info
         Return Global.L32A_Simulator_Korbdisplay.My.MyProject.Forms.Info
     End Function
 
@@ -35,16 +35,16 @@ Module Sim
     End Sub
 
     Function Value(ByVal name As String) As Object
-        Return GetType(Main).GetField(name, Flags).GetValue(M())
+        Return GetType(Main).GetField(name, Flags).GetValue(MainWindow())
     End Function
 
     Sub SetValue(ByVal name As String, ByVal v As Object)
-        GetType(Main).GetField(name, Flags).SetValue(M(), v)
+        GetType(Main).GetField(name, Flags).SetValue(MainWindow(), v)
     End Sub
 
     ''' <summary>Main on page 100 with the ladder as init leaves it, level and flat.</summary>
     Function Home() As Main
-        Dim f As Main = M()
+        Dim f As Main = MainWindow()
         SetValue("Aufrichtewinkel", 0.0)
         SetValue("Korbarmwinkel", 0.0)
         f.init()
@@ -64,7 +64,7 @@ Module Sim
 
     ''' <summary>The joystick arrows shown, in the order of Main.js.</summary>
     Function Arrows() As String
-        Dim f As Main = M()
+        Dim f As Main = MainWindow()
         Dim a As PictureBox() = {f.pb_JS_L_N, f.pb_JS_L_O, f.pb_JS_L_S, f.pb_JS_L_W, f.pb_JS_R_N, f.pb_JS_R_O, f.pb_JS_R_S, f.pb_JS_R_W}
         Return String.Join("", a.Select(Function(p) If(p.Visible, "1", "0")))
     End Function
