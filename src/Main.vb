@@ -71,8 +71,6 @@ Public Class Main
         Panel_Abstützinfo.Size = DisplaySize_Full
         wb_status.Location = New Point(178, 110)
         wb_status.Size = DisplaySize_Full
-        ZeichenflächeX = Panel_MainDisplay.Width
-        ZeichenflächeY = Panel_MainDisplay.Height
 
         Leiterlänge = 8
         LeiterlängeMax = 30
